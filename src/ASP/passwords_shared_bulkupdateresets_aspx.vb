@@ -77,7 +77,7 @@ Namespace ASP
         ''' <summary>
         ''' Invoke gets Nothing as its target because the helper methods are shared.
         ''' </summary>
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If
