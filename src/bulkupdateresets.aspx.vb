@@ -218,6 +218,8 @@ Public Class passwords_shared_bulkupdateresets
         Dim dt As DataTable = PrivilegedAccount.QueryUserAccessToPrivilegedAccounts(Session("UserID"), False, True)
         Dim counter As Integer = 0
 
+        ' The search filter lists the same accounts, after an empty choice that filters on none of them.
+        PrivilegedAccountSearch.Items.Add(New RadComboBoxItem("", ""))
         For Each dr As System.Data.DataRow In dt.Rows
             ' Only accounts from the current site are listed, plus the row whose ID is "0", which
             ' is kept whatever its site.
@@ -226,6 +228,7 @@ Public Class passwords_shared_bulkupdateresets
                 item.Text = dr("Description").ToString()
                 item.Value = dr("PrivilegedAccountID")
                 item.ToolTip = "UserName = " & dr("UserName").ToString()
+                PrivilegedAccountSearch.Items.Add(New RadComboBoxItem(item.Text, item.Value))
 
                 ' ensure that the previously selected privileged account defaults.
                 If dr("PrivilegedAccountID").ToString() = PreviouslySelectedPrivilegedAccountID Then
