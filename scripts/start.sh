@@ -7,6 +7,7 @@ port=${PORT:-8080}
 fastcgi_port=${FASTCGI_PORT:-9000}
 run=/tmp/security-site
 mkdir -p "$run"
+bash "$root/scripts/install.sh"
 
 # PostgreSQL: the database and its role, then the schema and seed.
 pg_ctlcluster 15 main status >/dev/null 2>&1 || pg_ctlcluster 15 main start
