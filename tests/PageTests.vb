@@ -49,6 +49,10 @@ Public Class PageTests
 
     <Fact>
     Public Sub OnlyAdministratorsOfTheListOpenThePageUnlessComingFromAdministration()
+        Browser.Open(Browser.PagePath)
+        Assert.Equal(HttpStatusCode.Found, Browser.Status)
+        Assert.StartsWith("/signin.ashx?ReturnUrl=", Browser.Location)
+
         OpenPageAs("bbrown")
         Assert.Equal(HttpStatusCode.Found, Browser.Status)
         Assert.Equal("/error/recordnotfound.aspx", Browser.Location)
@@ -177,6 +181,18 @@ Public Class PageTests
         Assert.Equal({1, 2}, Audits.Rows.Cast(Of DataRow)().Select(Function(dr) CInt(dr("passwordid"))))
         Assert.Equal({"jsmith", "Password Updated", 1}, {Audits.Rows(0)("userid"), Audits.Rows(0)("activity"), Audits.Rows(0)("passwordlistid")})
         Assert.Equal("John Smith (jsmith) updated one or more Password Reset Options for the Password 'Web Server 01' (Windows Servers). (Title = Web Server 01, UserName = administrator, Description = Production web server).", Audits.Rows(0)("description"))
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsStopsAtThatPasswordLogsTheErrorAndShowsNoMessage()
+        OpenPageAs("jsmith")
+        Browser.PostBack("SearchButton", "", Fields("SearchFields", "web"))
+        Browser.PostBack("ChangeCheckBox2", "", Fields("ChangeCheckBox2", "on"))
+        Browser.PostBack("SaveButton", "", Fields("AddDaysToExpiryDate", "soon"))
+
+        Assert.DoesNotContain("displayPopupMessage(", Browser.Body)
+        Assert.Equal(0, Database.Query("SELECT * FROM auditing").Rows.Count)
+        Assert.Equal("General Error", Database.Query("SELECT category FROM debuginfo").Rows(0)(0))
     End Sub
 
     <Fact>
