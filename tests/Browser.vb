@@ -1,8 +1,3 @@
-Imports System.Net
-Imports System.Net.Http
-Imports System.Text
-Imports System.Text.RegularExpressions
-
 ' Drives the page over HTTP as a browser does: keeps the session cookie and posts back the form's fields
 ' with the event target.
 Public Class Browser

@@ -1,5 +1,3 @@
-Imports System.Configuration
-Imports System.IO
 Imports Npgsql
 
 ' The seeded database that the site and the data layer share.

@@ -1,5 +1,3 @@
-Imports System.Net
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' One test a job, driving the page over HTTP as the start command serves it.

@@ -1,5 +1,3 @@
-Imports System.Configuration
-Imports System.Web
 Imports Npgsql
 
 Namespace Passwordstate

@@ -1,5 +1,3 @@
-Imports System.Text
-
 Namespace Passwordstate
 
     Public Class Crypto

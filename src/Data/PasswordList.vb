@@ -1,4 +1,3 @@
-Imports System.Web
 Imports Npgsql
 
 Namespace Passwordstate

@@ -2,9 +2,6 @@
 ' name and a password list id (and optionally FromAdministration=True), it fills the session keys that the
 ' page reads from the user's row and the system settings, then sends the browser on. Without a user name it
 ' shows a plain form asking for them.
-Imports System.Configuration
-Imports System.Web
-Imports System.Web.SessionState
 Imports Npgsql
 
 Public Class SignInStandIn

@@ -1,8 +1,6 @@
 ' Stand-in for the Telerik UI for ASP.NET AJAX script and AJAX controls (a commercial library no registry
 ' here serves). Without Telerik's client script every request is a full postback, so the AJAX manager and
 ' panel only hold and render their contents.
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 <Assembly: WebResource("Telerik.Web.UI.Skins.Metro.Common.radActionsSprite.png", "image/png")>
 

@@ -1,7 +1,5 @@
 ' Stand-in for the Telerik UI for ASP.NET AJAX combo box (a commercial library no registry here serves):
 ' a plain HTML select, with full postbacks and no Telerik client script.
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 

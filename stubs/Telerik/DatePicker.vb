@@ -1,8 +1,5 @@
 ' Stand-in for the Telerik UI for ASP.NET AJAX date picker (a commercial library no registry here serves):
 ' a browser date input inside a span, with full postbacks and no Telerik client script.
-Imports System.Globalization
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 

@@ -2,9 +2,6 @@
 ' table with a header per visible column and a row per item, sort links in the header and page links below,
 ' all full postbacks. The rows of the page shown are kept, rendered, in view state, so a postback that does
 ' not rebind shows them again; paging and sorting ask the page for data through NeedDataSource.
-Imports System.Web
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 

@@ -1,8 +1,6 @@
 ' Stand-in for the Telerik UI for ASP.NET AJAX tab strip and multipage (a commercial library no registry
 ' here serves): tabs are postback links that show the page view at the same index; the page views not
 ' shown are hidden, not left out, so their inputs still post.
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 
