@@ -31,7 +31,8 @@ sed -e "s#@RUN@#$run#g" -e "s#@SITE@#$root/src#g" -e "s#@PORT@#$port#g" -e "s#@F
 nginx -c "$run/nginx.conf" -p "$run"
 
 for i in $(seq 1 60); do
-    curl -s -o /dev/null "http://127.0.0.1:$port/signin.ashx" && break
+    curl -sf -o /dev/null "http://127.0.0.1:$port/signin.ashx" && break
     sleep 1
 done
+curl -sf -o /dev/null "http://127.0.0.1:$port/signin.ashx" || { echo "The site did not start: see $run/fastcgi.log" >&2; exit 1; }
 echo "Site: http://127.0.0.1:$port/signin.ashx?UserName=jsmith&PasswordListID=1"
