@@ -274,13 +274,14 @@ Namespace Telerik.Web.UI
                 count = Math.Min(PageSize, view.Count - first)
             End If
 
+            Dim columns As List(Of GridColumn) = VisibleColumns()
             MasterTableView.Items.Clear()
             For index As Integer = first To first + count - 1
                 Dim item As New GridItem()
                 item.DataItem = view(index)
                 item.DataItemIndex = index
                 Controls.Add(item)
-                For Each column As GridColumn In VisibleColumns()
+                For Each column As GridColumn In columns
                     Dim cell As New TableCell()
                     cell.ApplyStyle(column.ItemStyle)
                     item.Cells.Add(cell)
