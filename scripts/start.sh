@@ -10,7 +10,14 @@ mkdir -p "$run"
 bash "$root/scripts/install.sh"
 
 # PostgreSQL: the database and its role, then the schema and seed.
-pg_ctlcluster 15 main status >/dev/null 2>&1 || pg_ctlcluster 15 main start
+# Wait until it takes connections, starting it whenever it is down: a server that is still starting or
+# restarting, or one killed with the machine that left its socket behind, refuses them for a while.
+for i in $(seq 1 60); do
+    pg_isready -q && break
+    pg_ctlcluster 15 main status >/dev/null 2>&1 || pg_ctlcluster 15 main start || true
+    sleep 1
+done
+pg_isready -q || { tail -20 /var/log/postgresql/postgresql-15-main.log >&2; echo "PostgreSQL did not start" >&2; exit 1; }
 su postgres -c "psql -q -tc \"SELECT 1 FROM pg_roles WHERE rolname = 'security'\"" | grep -q 1 ||
     su postgres -c "psql -q -c \"CREATE ROLE security LOGIN PASSWORD 'security'\""
 su postgres -c "psql -q -tc \"SELECT 1 FROM pg_database WHERE datname = 'security'\"" | grep -q 1 ||
