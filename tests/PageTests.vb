@@ -108,10 +108,13 @@ Public Class PageTests
 
         Browser.PostBack("RadGrid1", "Sort$Title")
         Assert.Equal("Backup Server", Browser.GridTitles().First())
+        ' The expiry dates keep the user's culture (en-US) on every rebind, not only the search's.
+        Assert.Equal("4/12/2027", Browser.GridRows().First()(4))
         Browser.PostBack("RadGrid1", "Sort$Title")
         Assert.Equal("Web Server 02", Browser.GridTitles().First())
         Browser.PostBack("RadGrid1", "Page$1")
         Assert.Equal({"Build Agent", "Backup Server"}, Browser.GridTitles())
+        Assert.Equal({"12/31/2026", "4/12/2027"}, Browser.GridRows().Select(Function(r) r(4)))
         ' A postback that does not rebind keeps the page shown.
         Browser.PostBack("ImageComboBox2", "", Fields("ImageComboBox2", "2"))
         Assert.Equal({"Build Agent", "Backup Server"}, Browser.GridTitles())

@@ -298,7 +298,7 @@ Namespace Telerik.Web.UI
                 MasterTableView.Items.Add(item)
             Next
             ViewState("Rows") = MasterTableView.Items.Select(Function(i) i.Html).ToArray()
-            ViewState("Formats") = Columns.Select(Function(c) If(TryCast(c, GridBoundColumn)?.DataFormatString, "")).ToArray()
+            ViewState("Formats") = MasterTableView.Columns.Select(Function(c) If(TryCast(c, GridBoundColumn)?.DataFormatString, "")).ToArray()
         End Sub
 
         Protected Overrides Sub LoadViewState(savedState As Object)
