@@ -461,9 +461,9 @@ Public Class passwords_shared_bulkupdateresets
         ' update the resetsettings for each password
         Dim dt As New DataTable
 
-        ' Each password is updated and then audited in turn; an exception stops the loop, leaving
-        ' earlier passwords updated and audited and later ones untouched, and the success popup is
-        ' not shown.
+        ' Each password is updated and then audited in turn, all in one transaction; an exception
+        ' stops the loop and rolls back every change and audit made so far, and the user is told
+        ' that nothing was saved.
         Try
             Dim BeginDate As Object = Nothing
             Dim EndDate As Object = Nothing
@@ -481,28 +481,31 @@ Public Class passwords_shared_bulkupdateresets
             ' again.
             dt = Passwordstate.Password.QueryPasswords_BulkResetUpdate(Session("PasswordListID"), SearchFields.Text, ImageComboBox2.SelectedValue, BeginDate, EndDate, SearchPasswordResetEnabled.Checked, PrivilegedAccountSearch.SelectedValue)
 
-            For Each dr As DataRow In dt.Rows
-                ' All selected settings and the ChangeCheckBox flags are sent for every matching
-                ' password, so each one receives the same values.
-                Passwordstate.Password.UpdatePasswordResetSettings(dr("PasswordID"), ImageComboBox.SelectedValue, Raddatepicker1.DbSelectedDate, PasswordResetEnabled.Checked, ChangeCheckBox1.Checked, Scripts.SelectedValue, PrivilegedAccounts.SelectedValue, ChangeCheckBox2.Checked, EnablePasswordResetSchedule.Checked, AG_HourRadComboBox.SelectedValue, AG_MinuteRadComboBox.SelectedValue, AddDaysToExpiryDate.Text, ChangeCheckBox4.Checked, ValidationScripts.SelectedValue, Val_HourRadComboBox.SelectedValue, Val_MinuteRadComboBox.SelectedValue, HeartbeatEnabled.Checked)
+            Using Scope As New System.Transactions.TransactionScope()
+                For Each dr As DataRow In dt.Rows
+                    ' All selected settings and the ChangeCheckBox flags are sent for every matching
+                    ' password, so each one receives the same values.
+                    Passwordstate.Password.UpdatePasswordResetSettings(dr("PasswordID"), ImageComboBox.SelectedValue, Raddatepicker1.DbSelectedDate, PasswordResetEnabled.Checked, ChangeCheckBox1.Checked, Scripts.SelectedValue, PrivilegedAccounts.SelectedValue, ChangeCheckBox2.Checked, EnablePasswordResetSchedule.Checked, AG_HourRadComboBox.SelectedValue, AG_MinuteRadComboBox.SelectedValue, AddDaysToExpiryDate.Text, ChangeCheckBox4.Checked, ValidationScripts.SelectedValue, Val_HourRadComboBox.SelectedValue, Val_MinuteRadComboBox.SelectedValue, HeartbeatEnabled.Checked)
 
-                ' add auditing
-                Dim AuditDescription As String = HttpContext.Current.Session("FirstName") & " " & HttpContext.Current.Session("Surname") & " (" & HttpContext.Current.Session("UserID") & ") updated one or more Password Reset Options for the Password '" & dr("Title").ToString() & "' (" & dr("PasswordList").ToString() & "). "
-                Dim SubDescription As String = "(Title = " & dr("Title").ToString()
+                    ' add auditing
+                    Dim AuditDescription As String = HttpContext.Current.Session("FirstName") & " " & HttpContext.Current.Session("Surname") & " (" & HttpContext.Current.Session("UserID") & ") updated one or more Password Reset Options for the Password '" & dr("Title").ToString() & "' (" & dr("PasswordList").ToString() & "). "
+                    Dim SubDescription As String = "(Title = " & dr("Title").ToString()
 
-                If dr("UserName").ToString() <> "" Then
-                    SubDescription += ", UserName = " & dr("UserName").ToString()
-                End If
+                    If dr("UserName").ToString() <> "" Then
+                        SubDescription += ", UserName = " & dr("UserName").ToString()
+                    End If
 
-                If dr("Description").ToString() <> "" Then
-                    SubDescription += ", Description = " & dr("Description").ToString()
-                End If
-                AuditDescription += SubDescription & ")."
+                    If dr("Description").ToString() <> "" Then
+                        SubDescription += ", Description = " & dr("Description").ToString()
+                    End If
+                    AuditDescription += SubDescription & ")."
 
-                ' The audit is recorded against each row's own list and password IDs, as returned
-                ' by the query.
-                Passwordstate.Audit.AddAuditing("Password Updated", AuditDescription, dr("PasswordListID"), dr("PasswordID"))
-            Next
+                    ' The audit is recorded against each row's own list and password IDs, as returned
+                    ' by the query.
+                    Passwordstate.Audit.AddAuditing("Password Updated", AuditDescription, dr("PasswordListID"), dr("PasswordID"))
+                Next
+                Scope.Complete()
+            End Using
 
             ' and finally update the screen and display a populate message
             Dim strJavascript As String = "displayPopupMessage('Password Reset Options have been successfully updated.');"
@@ -512,6 +515,7 @@ Public Class passwords_shared_bulkupdateresets
             HttpContext.Current.Session("ErrorCode") = ex.Message.ToString
             HttpContext.Current.Session("stacktrace") = ex.StackTrace.ToString
             Common.AddDebugInfoData("General Error", "Error Code = " & ex.Message.ToString & ", StackTrace = " & ex.StackTrace.ToString, "Error")
+            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "myJavaScript", "displayPopupMessage('Password Reset Options could not be updated, and no password was changed.');", True)
 
         Finally
             dt.Dispose()
