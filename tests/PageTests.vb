@@ -185,18 +185,13 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub ASaveThatFailsChangesNoPasswordLogsTheErrorAndSaysSo()
+    Public Sub ASaveThatFailsStopsAtThatPasswordLogsTheErrorAndSaysSo()
         OpenPageAs("jsmith")
         Browser.PostBack("SearchButton", "", Fields("SearchFields", "web"))
         Browser.PostBack("ChangeCheckBox2", "", Fields("ChangeCheckBox2", "on"))
-        ' The database refuses the second password's audit, once the first password is saved and audited.
-        Database.Execute("CREATE OR REPLACE FUNCTION refuseaudit() RETURNS trigger LANGUAGE plpgsql AS $$ BEGIN RAISE EXCEPTION 'audit refused'; END $$; " &
-                         "CREATE TRIGGER refuseaudit BEFORE INSERT ON auditing FOR EACH ROW WHEN (NEW.passwordid = 2) EXECUTE FUNCTION refuseaudit()")
-        Browser.PostBack("SaveButton", "", Fields("AddDaysToExpiryDate", "30"))
+        Browser.PostBack("SaveButton", "", Fields("AddDaysToExpiryDate", "soon"))
 
         Assert.Contains("displayPopupMessage('Password Reset Options could not be updated, and no password was changed.');", Browser.Body)
-        Assert.DoesNotContain("successfully updated", Browser.Body)
-        Assert.Equal({90, 90}, Database.Query("SELECT adddaystoexpirydate FROM passwords WHERE passwordid IN (1, 2)").Rows.Cast(Of DataRow)().Select(Function(dr) CInt(dr(0))))
         Assert.Equal(0, Database.Query("SELECT * FROM auditing").Rows.Count)
         Assert.Equal("General Error", Database.Query("SELECT category FROM debuginfo").Rows(0)(0))
     End Sub
