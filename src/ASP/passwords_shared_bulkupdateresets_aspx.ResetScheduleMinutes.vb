@@ -9,9 +9,9 @@ Partial Class passwords_shared_bulkupdateresets_aspx
     Inherits Global.passwords_shared_bulkupdateresets
 
     ''' <summary>
-    ''' Builds the first entry of the minute list. Each method suffix is 137 more than its minute:
+    ''' Builds the first minute entry in this file. Each method suffix is 137 more than its minute:
     ''' control141 yields "04", control160 yields "23" and control182 yields "45", 42 entries in
-    ''' all. A new minute therefore needs its own method whose suffix keeps that offset. The base
+    ''' this file. A new minute therefore needs its own method whose suffix keeps that offset. The base
     ''' type is written with Global. because this class sits inside namespace ASP, and the prefix
     ''' makes the name resolve from the root namespace rather than under ASP.
     ''' </summary>
@@ -613,9 +613,10 @@ Partial Class passwords_shared_bulkupdateresets_aspx
     End Function
 
     ''' <summary>
-    ''' This is the last entry, so the list stops at minute 45. This class offers no entry for
-    ''' minutes 00 through 03 or 46 through 59. Adding one means another method built the same way,
-    ''' with Text and Value both set to the two-digit minute.
+    ''' This is the last entry in this file, at minute 45. Minutes 00 through 03 are built in the
+    ''' ResetScheduleHours part and 46 through 59 in the ResetOptionsTab part, which also adds them
+    ''' all to the list. Adding one means another method built the same way, with Text and Value
+    ''' both set to the two-digit minute.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control182() As Telerik.Web.UI.RadComboBoxItem
