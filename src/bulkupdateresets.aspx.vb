@@ -438,11 +438,11 @@ Public Class passwords_shared_bulkupdateresets
             ChangeCheckBox2.Enabled = True
             ' The tab is found by its display text; renaming the tab means FindTabByText returns
             ' Nothing and this line throws.
-            CType(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Enabled = True
+            RadTabStrip1.FindTabByText("Reset Options").Enabled = True
         Else
             ChangeCheckBox1.Enabled = False
             ChangeCheckBox2.Enabled = False
-            CType(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Enabled = False
+            RadTabStrip1.FindTabByText("Reset Options").Enabled = False
         End If
     End Sub
 
@@ -450,10 +450,10 @@ Public Class passwords_shared_bulkupdateresets
         If HeartbeatEnabled.Checked Then
             ChangeCheckBox4.Enabled = True
             ' The tab is found by its display text, so renaming it breaks this lookup.
-            CType(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Enabled = True
+            RadTabStrip1.FindTabByText("Heartbeat Options").Enabled = True
         Else
             ChangeCheckBox4.Enabled = False
-            CType(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Enabled = False
+            RadTabStrip1.FindTabByText("Heartbeat Options").Enabled = False
         End If
     End Sub
 

@@ -16,13 +16,7 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function __BuildControl__control305() As LiteralControl
             Dim literal As New LiteralControl(vbCrLf & vbCrLf & "        " & vbCrLf & "    ")
-            Dim traceData As Object() = New Object(4) {}
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 53108
-            traceData(3) = 18
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 53108, 18, True})
             Return literal
         End Function
 
@@ -58,26 +52,14 @@ Namespace ASP
             parser.AddParsedSubObject(permissionsBox)
             Dim literal305 As LiteralControl = __BuildControl__control305()
             parser.AddParsedSubObject(literal305)
-            Dim traceData As Object() = New Object(4) {}
-            traceData(0) = form
-            traceData(1) = Nothing
-            traceData(2) = 3029
-            traceData(3) = 50104
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {form, Nothing, 3029, 50104, False})
             Return form
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control306() As LiteralControl
             Dim literal As New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>")
-            Dim traceData As Object() = New Object(4) {}
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 53133
-            traceData(3) = 18
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 53133, 18, True})
             Return literal
         End Function
 

@@ -10,7 +10,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control287() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "53"
         __ctrl.Value = "53"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50648, 48, False})
@@ -21,7 +21,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control288() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "54"
         __ctrl.Value = "54"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50766, 48, False})
@@ -32,7 +32,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control289() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "55"
         __ctrl.Value = "55"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50884, 48, False})
@@ -43,7 +43,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control290() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "56"
         __ctrl.Value = "56"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51002, 48, False})
@@ -54,7 +54,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control291() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "57"
         __ctrl.Value = "57"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51120, 48, False})
@@ -65,7 +65,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control292() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "58"
         __ctrl.Value = "58"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51238, 48, False})
@@ -76,7 +76,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     Private Function __BuildControl__control293() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "59"
         __ctrl.Value = "59"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51356, 48, False})
@@ -212,7 +212,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
         __ctrl = New Global.Telerik.Web.UI.RadComboBox
         Me.Val_MinuteRadComboBox = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "Val_MinuteRadComboBox"
         __ctrl.Skin = "Metro"
         __ctrl.Width = New System.Web.UI.WebControls.Unit(45, System.Web.UI.WebControls.UnitType.Pixel)
@@ -269,7 +269,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Dim __ctrl As Global.Telerik.Web.UI.RadPageView
         __ctrl = New Global.Telerik.Web.UI.RadPageView
         Me.PasswordValidationTab = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "PasswordValidationTab"
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control201()
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
@@ -299,7 +299,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Dim __ctrl As Global.Telerik.Web.UI.RadMultiPage
         __ctrl = New Global.Telerik.Web.UI.RadMultiPage
         Me.RadMultiPage1 = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "RadMultiPage1"
         __ctrl.SelectedIndex = 0
         __ctrl.Width = New System.Web.UI.WebControls.Unit(1195, System.Web.UI.WebControls.UnitType.Pixel)
@@ -404,7 +404,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Dim __ctrl As Global.Telerik.Web.UI.RadAjaxPanel
         __ctrl = New Global.Telerik.Web.UI.RadAjaxPanel
         Me.MainPanel = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "MainPanel"
         __ctrl.Width = New System.Web.UI.WebControls.Unit(100, System.Web.UI.WebControls.UnitType.Percentage)
         __ctrl.Height = New System.Web.UI.WebControls.Unit(100, System.Web.UI.WebControls.UnitType.Percentage)

@@ -1,6 +1,5 @@
 Imports Telerik.Web.UI
 Imports System.Web.UI.WebControls
-Imports System.Data.SqlClient
 Imports System.Web.UI
 Imports System.web
 

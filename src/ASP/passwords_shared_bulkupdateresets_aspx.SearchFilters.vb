@@ -81,7 +81,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Dim __ctrl3 As Global.System.Web.UI.LiteralControl
         Dim __ctrl4 As Global.Telerik.Web.UI.RadComboBox
         Dim __ctrl5 As Global.System.Web.UI.LiteralControl
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __ctrl2 = Me.__BuildControlNodeImage2
         __parser.AddParsedSubObject(__ctrl2)
@@ -232,7 +232,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         __ctrl.CssClass = "stLink2"
         __ctrl.OnClientClick = "showLoadingImage();"
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control40
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 10473, 127, False)
         Return __ctrl
@@ -272,7 +272,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         __ctrl.ID = "ClearButton"
         __ctrl.CssClass = "stLink2"
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control42
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 10875, 89, False)
         Return __ctrl
@@ -344,7 +344,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control48(ByVal __ctrl As Global.System.Web.UI.Control)
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control49
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
     End Sub
 
@@ -402,7 +402,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control52(ByVal __ctrl As Global.System.Web.UI.Control)
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control53
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
     End Sub
 
@@ -453,7 +453,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control55(ByVal __ctrl As Global.System.Web.UI.Control)
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control56
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
     End Sub
 

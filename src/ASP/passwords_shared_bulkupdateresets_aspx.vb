@@ -182,7 +182,7 @@ Namespace ASP
             ' Children are added in render order: stylesheets, scripts, title, litHead, then the
             ' style block. Moving a call changes where its output lands in the head.
             Dim __ctrl1 As HtmlLink = Me.__BuildControl__control3()
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             Dim __ctrl2 As HtmlLink = Me.__BuildControl__control4()
             __parser.AddParsedSubObject(__ctrl2)
