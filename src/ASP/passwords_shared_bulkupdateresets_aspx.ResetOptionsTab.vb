@@ -13,20 +13,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="46" Value="46" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "46"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "46"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36325, 48, False})
-#End Region
 
         __BuildControl__control183 = __ctrl
 
@@ -43,20 +37,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="47" Value="47" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "47"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "47"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36443, 48, False})
-#End Region
 
         __BuildControl__control184 = __ctrl
 
@@ -73,20 +61,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="48" Value="48" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "48"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "48"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36561, 48, False})
-#End Region
 
         __BuildControl__control185 = __ctrl
 
@@ -103,20 +85,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="49" Value="49" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "49"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "49"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36679, 48, False})
-#End Region
 
         __BuildControl__control186 = __ctrl
 
@@ -133,20 +109,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="50" Value="50" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "50"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "50"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36797, 48, False})
-#End Region
 
         __BuildControl__control187 = __ctrl
 
@@ -163,20 +133,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="51" Value="51" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "51"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "51"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36915, 48, False})
-#End Region
 
         __BuildControl__control188 = __ctrl
 
@@ -193,20 +157,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="52" Value="52" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "52"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "52"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37033, 48, False})
-#End Region
 
         __BuildControl__control189 = __ctrl
 
@@ -223,20 +181,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="53" Value="53" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "53"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "53"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37151, 48, False})
-#End Region
 
         __BuildControl__control190 = __ctrl
 
@@ -253,20 +205,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="54" Value="54" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "54"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "54"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37269, 48, False})
-#End Region
 
         __BuildControl__control191 = __ctrl
 
@@ -283,20 +229,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="55" Value="55" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "55"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "55"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37387, 48, False})
-#End Region
 
         __BuildControl__control192 = __ctrl
 
@@ -313,20 +253,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="56" Value="56" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "56"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "56"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37505, 48, False})
-#End Region
 
         __BuildControl__control193 = __ctrl
 
@@ -343,20 +277,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="57" Value="57" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "57"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "57"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37623, 48, False})
-#End Region
 
         __BuildControl__control194 = __ctrl
 
@@ -373,20 +301,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="58" Value="58" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "58"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "58"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37741, 48, False})
-#End Region
 
         __BuildControl__control195 = __ctrl
 
@@ -403,20 +325,14 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="59" Value="59" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "59"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "59"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37859, 48, False})
-#End Region
 
         __BuildControl__control196 = __ctrl
 
@@ -433,7 +349,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim comboBoxItem As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="00" Value="00" />
         comboBoxItem = Me.__BuildControl__control137()
         __ctrl.Add(comboBoxItem)
@@ -674,7 +589,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         comboBoxItem = Me.__BuildControl__control196()
         __ctrl.Add(comboBoxItem)
 
-#End Region
 
     End Sub
 
@@ -689,7 +603,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
 
-#Region "Control Tree"
         '<Telerik:RadComboBox runat="server" ID="AG_MinuteRadComboBox" Skin="Metro" Width="45px" DropDownWidth="280px" DropDownCssClass="multipleRowsColumns">
         '    <Items>
         '        <Telerik:RadComboBoxItem runat="server" Text="00" Value="00" /> ... <Telerik:RadComboBoxItem runat="server" Text="59" Value="59" />
@@ -700,22 +613,15 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Me.AG_MinuteRadComboBox = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.ID = "AG_MinuteRadComboBox"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Skin = "Metro"
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(45.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.DropDownWidth = New Global.System.Web.UI.WebControls.Unit(280.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.DropDownCssClass = "multipleRowsColumns"
 
         Me.__BuildControl__control136(__ctrl.Items)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30605, 7460, False})
-#End Region
 
         __BuildControlAG_MinuteRadComboBox = __ctrl
 
@@ -732,13 +638,11 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         '&nbsp;Minute, and add
         __ctrl = New Global.System.Web.UI.LiteralControl
         __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    &nbsp;Minute, and add" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38065, 129, True})
-#End Region
 
         __BuildControl__control197 = __ctrl
 
@@ -755,24 +659,18 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.WebControls.TextBox
 
-#Region "Control Tree"
         '<asp:TextBox runat="server" ID="AddDaysToExpiryDate" Width="30px" MaxLength="255" Text="90" />
         __ctrl = New Global.System.Web.UI.WebControls.TextBox
 
         Me.AddDaysToExpiryDate = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.ID = "AddDaysToExpiryDate"
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(30.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.MaxLength = 255
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "90"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38194, 106, False})
-#End Region
 
         __BuildControlAddDaysToExpiryDate = __ctrl
 
@@ -789,7 +687,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         'Days to the Expiry Date
         '</div>
         '</div>
@@ -798,7 +695,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
             "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38300, 231, True})
-#End Region
 
         __BuildControl__control198 = __ctrl
 
@@ -815,13 +711,10 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-#Region "Control Tree"
         '<div runat="server" ID="Div1" style="padding-top: 5px;">
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
 
         Me.Div1 = __ctrl
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.ID = "Div1"
 
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
@@ -838,7 +731,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         __parser.AddParsedSubObject(Me.__BuildControl__control198)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 26960, 11577, False})
-#End Region
 
         __BuildControlDiv1 = __ctrl
 
@@ -855,7 +747,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         '</div>
         '                                    </fieldset>
         '                                    <br />                         
@@ -867,7 +758,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
             ">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38537, 236, True})
-#End Region
 
         __BuildControl__control199 = __ctrl
 
@@ -884,15 +774,12 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadPageView
 
-#Region "Control Tree"
         '<telerik:RadPageView runat="server" ID="PasswordResetOptionsTab">
         __ctrl = New Global.Telerik.Web.UI.RadPageView
 
         Me.PasswordResetOptionsTab = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.ID = "PasswordResetOptionsTab"
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
@@ -913,7 +800,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         __parser.AddParsedSubObject(Me.__BuildControl__control199)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 22943, 15852, False})
-#End Region
 
         __BuildControlPasswordResetOptionsTab = __ctrl
 
@@ -930,7 +816,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         '<!-- End of Reset Options Tab -->
         '
         '                            <!-- Beginning of Heartbeat Options Tab -->
@@ -939,7 +824,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- End of Reset Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Beginning of Heartbeat Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38795, 168, True})
-#End Region
 
         __BuildControl__control200 = __ctrl
 
@@ -956,7 +840,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         '<div id="PasswordValidationDiv" style="padding: 10px;">
         '
         '                                    Select which Account Heartbeat Options below you would like to change for the selected password records. 
@@ -970,7 +853,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
             "set style=""width: 645px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <legend>"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39026, 405, True})
-#End Region
 
         __BuildControl__control201 = __ctrl
 
@@ -987,20 +869,16 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
 
-#Region "Control Tree"
         '<asp:CheckBox ID="ChangeCheckBox4" runat="server" AutoPostBack="true" />
         __ctrl = New Global.System.Web.UI.WebControls.CheckBox
 
         Me.ChangeCheckBox4 = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.ID = "ChangeCheckBox4"
         __ctrl.AutoPostBack = True
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39431, 72, False})
-#End Region
 
         __BuildControlChangeCheckBox4 = __ctrl
 
@@ -1017,7 +895,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         ' <span style="color: red;">Change Heartbeat Validation Options</span></legend>
         '<div style="padding: 5px;">
         'Select the <strong>Password Validation Script</strong> to use for the Heartbeat verification, ...<br /><br />
@@ -1027,7 +904,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
             "e to validate the password is correct:<br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39503, 423, True})
-#End Region
 
         __BuildControl__control202 = __ctrl
 
@@ -1044,12 +920,10 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-#Region "Control Tree"
         __ctrl = New Global.System.Web.UI.LiteralControl
         __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39971, 50, True})
-#End Region
 
         __BuildControl__control203 = __ctrl
 
@@ -1066,21 +940,15 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="- Select Validation Script -" Font-Italic="true" Value="0" />
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Text = "- Select Validation Script -"
         __ctrl.Font.Italic = True
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Value = "0"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 40424, 92, False})
-#End Region
 
         __BuildControl__control205 = __ctrl
 
@@ -1097,12 +965,10 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim comboBoxItem As Global.Telerik.Web.UI.RadComboBoxItem
 
-#Region "Control Tree"
         '<Telerik:RadComboBoxItem runat="server" Text="- Select Validation Script -" Font-Italic="true" Value="0" />
         comboBoxItem = Me.__BuildControl__control205()
         __ctrl.Add(comboBoxItem)
 
-#End Region
 
     End Sub
 
@@ -1117,7 +983,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
 
-#Region "Control Tree"
         '<telerik:RadComboBox runat="server" ID="ValidationScripts" Enabled="false" Skin="Metro" Width="414px" AutoPostBack="true" MaxHeight="220" NoWrap="true" Filter="Contains" CausesValidation="false" EmptyMessage="- Select Validation Script -" AllowCustomText="false" MarkFirstMatch="false">
         '    <Items>
         '        <Telerik:RadComboBoxItem runat="server" Text="- Select Validation Script -" Font-Italic="true" Value="0" />
@@ -1128,8 +993,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Me.ValidationScripts = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.ID = "ValidationScripts"
         __ctrl.Enabled = False
         __ctrl.Skin = "Metro"
@@ -1138,11 +1001,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         __ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.NoWrap = True
         __ctrl.CausesValidation = False
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.EmptyMessage = "- Select Validation Script -"
-
-        ' [ASP.passwords_shared_bulkupdateresets_aspx]
         __ctrl.Filter = Global.Telerik.Web.UI.RadComboBoxFilter.Contains
         __ctrl.AllowCustomText = False
         __ctrl.MarkFirstMatch = False
@@ -1150,7 +1009,6 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Me.__BuildControl__control204(__ctrl.Items)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 40021, 629, False})
-#End Region
 
         __BuildControlValidationScripts = __ctrl
 
