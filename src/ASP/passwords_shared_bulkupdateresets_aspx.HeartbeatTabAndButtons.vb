@@ -226,7 +226,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control294() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    &nbsp;Minute" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    &nbsp;Minute" & vbCrLf & "                                                </div>" & vbCrLf & "                                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51562, 168, True})
         Return __ctrl
     End Function
@@ -259,7 +259,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control295() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                       </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                       </div>" & vbCrLf & "                                    </fieldset>" & vbCrLf & vbCrLf & "                                    <br /><br />" & vbCrLf & "                                </div>" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51736, 218, True})
         Return __ctrl
     End Function
@@ -289,7 +289,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control296() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- End of Heartbeat Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                       " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- End of Heartbeat Options Tab -->" & vbCrLf & "                                                       " & vbCrLf & "                        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51976, 152, True})
         Return __ctrl
     End Function
@@ -330,7 +330,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control297() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <div style=""width: 1198px; text-align: right; float: left; padding-top: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        <div style=""width: 1198px; text-align: right; float: left; padding-top: 10px;"">" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52151, 135, True})
         Return __ctrl
     End Function
@@ -362,7 +362,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control299() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52397, 30, True})
         Return __ctrl
     End Function
@@ -394,7 +394,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control301() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        </div>" & vbCrLf & "                        <br /><br />" & vbCrLf & "                    </div>" & vbCrLf & "                </div>" & vbCrLf & "            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52541, 136, True})
         Return __ctrl
     End Function
@@ -439,7 +439,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control302() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("            " & vbCrLf & "        </div>" & vbCrLf & vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52700, 40, True})
         Return __ctrl
     End Function
@@ -461,7 +461,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control303() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                " & vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52860, 28, True})
         Return __ctrl
     End Function
@@ -482,7 +482,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control304() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52979, 10, True})
         Return __ctrl
     End Function

@@ -640,7 +640,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
 
         '&nbsp;Minute, and add
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    &nbsp;Minute, and add" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "
+        __ctrl.Text = vbCrLf & "                                                    &nbsp;Minute, and add" & vbCrLf & "                                                    "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38065, 129, True})
 
@@ -691,8 +691,8 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         '</div>
         '</div>
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    Days to the Expiry Date" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & _
-            "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "
+        __ctrl.Text = vbCrLf & "                                                    Days to the Expiry Date" & vbCrLf & "                                                " & _
+            "</div>" & vbCrLf & "                                            </div>" & vbCrLf & "                                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38300, 231, True})
 
@@ -754,8 +754,8 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         '                            
         __ctrl = New Global.System.Web.UI.LiteralControl
         __ctrl.Text = "" & _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <br />                         " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </div" & _
-            ">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+            vbCrLf & "                                        </div>" & vbCrLf & "                                    </fieldset>" & vbCrLf & "                                    <br />                         " & vbCrLf & "                                </div" & _
+            ">" & vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38537, 236, True})
 
@@ -821,7 +821,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         '                            <!-- Beginning of Heartbeat Options Tab -->
         '                            
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- End of Reset Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Beginning of Heartbeat Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        __ctrl.Text = vbCrLf & "                            <!-- End of Reset Options Tab -->" & vbCrLf & vbCrLf & "                            <!-- Beginning of Heartbeat Options Tab -->" & vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38795, 168, True})
 
@@ -848,9 +848,9 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         '                                        <legend>
         __ctrl = New Global.System.Web.UI.LiteralControl
         __ctrl.Text = "" & _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <div id=""PasswordValidationDiv"" style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    Select which Account Heartbeat Options below you would" & _
-            " like to change for the selected password records. " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                     <field" & _
-            "set style=""width: 645px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <legend>"
+            vbCrLf & "                                <div id=""PasswordValidationDiv"" style=""padding: 10px;"">" & vbCrLf & vbCrLf & "                                    Select which Account Heartbeat Options below you would" & _
+            " like to change for the selected password records. " & vbCrLf & "                                    <br /><br />" & vbCrLf & "                                     <field" & _
+            "set style=""width: 645px;"">" & vbCrLf & "                                        <legend>"
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39026, 405, True})
 
@@ -899,9 +899,9 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         '<div style="padding: 5px;">
         'Select the <strong>Password Validation Script</strong> to use for the Heartbeat verification, ...<br /><br />
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = " <span style=""color: red;"">Change Heartbeat Validation Options</span></legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <div style=""padding: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Select the <strong>Password Validation Script</s" & _
+        __ctrl.Text = " <span style=""color: red;"">Change Heartbeat Validation Options</span></legend>" & vbCrLf & "                                        <div style=""padding: 5px;"">" & vbCrLf & "                                            Select the <strong>Password Validation Script</s" & _
             "trong> to use for the Heartbeat verification, and what schedule you would like to us" & _
-            "e to validate the password is correct:<br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "
+            "e to validate the password is correct:<br /><br />" & vbCrLf & vbCrLf & "                                            "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39503, 423, True})
 
@@ -921,7 +921,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "
+        __ctrl.Text = vbCrLf & "                                                "
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39971, 50, True})
 
