@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' One test a job, driving the page over HTTP as the start command serves it.
+' One test for each thing a user does on the page, driving it over HTTP as the start command serves it.
 Public Class PageTests
 
     Private ReadOnly Browser As New Browser()
